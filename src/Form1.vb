@@ -284,8 +284,12 @@ Public Class Form1
         End Try
         maxy = "normal"
         Form3.Hide()
-        ' This is shown modally, so Load does not finish until it is closed.
+        ' This is shown modally, so Load does not finish until it is closed or hidden. Mono leaves
+        ' this form disabled when the ad ends by hiding, and ignores the ad's Close of a disabled
+        ' form, so both are done here. The ad's killer runs only once its prompt was clicked.
         Ads.ShowDialog()
+        Me.Enabled = True
+        If Not Ads.killer.Enabled Then Me.Close()
     End Sub
     Private Sub WebBrowser_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser.DocumentCompleted
         Try
