@@ -8,11 +8,11 @@ Public Class Form1
     ''' </summary>
     Private loc, cur As Point
     Dim rd As StreamReader
-    Dim op As OpenFileDialog
+    Dim op As New OpenFileDialog
     Dim mf As FileStream
     Dim wt As StreamWriter
     Dim testwt As StreamWriter
-    Dim sv As SaveFileDialog
+    Dim sv As New SaveFileDialog
     Private Enum Exec
         OLECMDID_OPTICAL_ZOOM = 63
     End Enum

@@ -22,6 +22,7 @@ Public Class StartTests
                    Assert.False(ad.Visible)
                    Assert.True(editor.Visible)
                    Assert.True(editor.Enabled)
+                   Assert.Equal("Untitle", editor.loclab.Text)
                End Sub)
     End Sub
 
