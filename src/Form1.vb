@@ -357,8 +357,8 @@ Public Class Form1
         Form3.control.SelectedIndex = 1
         Form3.Show()
     End Sub
-    Dim r As Object
-    Dim b As Object
+    Dim r As Object = My.Resources.bar_small_2
+    Dim b As Object = My.Resources.bar_small
     Private Sub filelab_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles filelab.Click, filebutt.Click
         filemenu.Show(filebutt, New Point(0, filebutt.Height))
         filebutt.BackgroundImage = r

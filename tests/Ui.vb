@@ -111,12 +111,14 @@ Friend Module Ui
     End Function
 
     ''' <summary>
-    ''' Shows a new Form1 as the program starts it and, once the ad offers its skip prompt, clicks
-    ''' it. The ad's countdown runs fast here; the start tests keep its real pace.
+    ''' Shows a new Form1, with a new ad and Customize window, as the program starts it and, once
+    ''' the ad offers its skip prompt, clicks it. The ad's countdown runs fast here; the start tests
+    ''' keep its real pace.
     ''' </summary>
     Function OpenEditor() As Form1
         Program.MyProject.Forms.Form1 = Nothing
         Program.MyProject.Forms.Ads = Nothing
+        Program.MyProject.Forms.Form3 = Nothing
         Program.MyProject.Forms.Ads.Waiter.Interval = 1
         SkipAd()
         Program.MyProject.Forms.Form1.Show()
