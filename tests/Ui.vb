@@ -1,7 +1,6 @@
 Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 
-
 ''' <summary>
 ''' Test helpers. One thread with a message loop holds every form of the tests, as the program's
 ''' own thread does, and timers on it answer the dialogs and message boxes that the forms open.
@@ -13,11 +12,11 @@ Friend Module Ui
         Dim made As Control = Nothing
         Dim ready As New Threading.ManualResetEvent(False)
         Dim loopThread As New Threading.Thread(Sub()
-                                         made = New Control()
-                                         made.CreateControl()
-                                         ready.Set()
-                                         Application.Run()
-                                     End Sub)
+                                                   made = New Control()
+                                                   made.CreateControl()
+                                                   ready.Set()
+                                                   Application.Run()
+                                               End Sub)
         loopThread.IsBackground = True
         loopThread.SetApartmentState(Threading.ApartmentState.STA)
         loopThread.Start()
