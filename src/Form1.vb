@@ -47,42 +47,29 @@ Public Class Form1
 
 
     ''' <summary>
-    ''' Ctrl+S, Ctrl+O, Ctrl+Alt+S, Ctrl+Alt+T and Ctrl+N start runner when the text box has focus.
-    ''' runner undoes one edit in the box 50 ms later. No return value is assigned, so the function
-    ''' returns False and the key is not marked as handled.
+    ''' The shortcut keys below return True, so they are marked as handled and their letter does not
+    ''' go on to the text box. Every other key returns False and goes on as usual.
     ''' </summary>
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
         Select Case keyData
             Case Keys.Control Or Keys.S
                 svv()
-                If Documentbox.Focused = True Then
-                    runner.Start()
-                End If
             Case Keys.Control Or Keys.O
                 openfile()
-                If Documentbox.Focused = True Then
-                    runner.Start()
-                End If
             Case Keys.Alt Or Keys.Control Or Keys.S
                 savefile()
-                If Documentbox.Focused = True Then
-                    runner.Start()
-                End If
             Case Keys.Shift Or Keys.Control Or Keys.A
                 Documentbox.SelectAll()
             Case Keys.Alt Or Keys.T
                 testnonsave()
             Case Keys.Alt Or Keys.Control Or Keys.T
                 testandsave()
-                If Documentbox.Focused = True Then
-                    runner.Start()
-                End If
             Case Keys.Control Or Keys.N
                 Newfile()
-                If Documentbox.Focused = True Then
-                    runner.Start()
-                End If
+            Case Else
+                Return False
         End Select
+        Return True
     End Function
 
     Private Sub Documentbox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Documentbox.TextChanged

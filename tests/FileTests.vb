@@ -121,6 +121,27 @@ Public Class FileTests
     End Sub
 
     ''' <summary>
+    ''' The keys come from the display as a user's do, so a shortcut that the form leaves unhandled
+    ''' goes on to type its letter.
+    ''' </summary>
+    <Fact>
+    Public Sub SaveKeySavesWithoutTypingItsLetter()
+        Dim page As String = Path.Combine(Ui.NewFolder(), "page.html")
+        Dim editor As Form1 = Nothing
+        Dim completed As Windows.Forms.Timer = Nothing
+        Ui.Run(Sub()
+                   editor = Ui.OpenEditor()
+                   Ui.Answer("Save", page)
+                   completed = Ui.Answer("OK")
+               End Sub)
+        Ui.Press(editor.Documentbox, "a b c ctrl+s", Function() Not completed.Enabled)
+        Ui.Run(Sub()
+                   Assert.Equal("abc", File.ReadAllText(page))
+                   Assert.Equal("abc", editor.Documentbox.Text)
+               End Sub)
+    End Sub
+
+    ''' <summary>
     ''' Mono 6.8 cannot hand a file to the desktop's opener, so the hand-off after the save throws.
     ''' </summary>
     <Fact>

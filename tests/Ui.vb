@@ -110,6 +110,22 @@ Friend Module Ui
     End Function
 
     ''' <summary>
+    ''' Clicks into the control and presses keys with xdotool ("a b c ctrl+s"), as a user does.
+    ''' This runs on the test's thread, so the forms' own message loop takes the keys as it takes a
+    ''' user's. It waits until done holds, then a moment more for the loop to finish with the keys.
+    ''' </summary>
+    Sub Press(ByVal target As Control, ByVal keys As String, ByVal done As Func(Of Boolean))
+        Dim centre As Point
+        Run(Sub() centre = target.PointToScreen(New Point(target.Width \ 2, target.Height \ 2)))
+        Process.Start("xdotool", String.Format("mousemove {0} {1} click 1 key {2}", centre.X, centre.Y, keys)).WaitForExit()
+        Dim ends As Date = Date.Now.AddSeconds(20)
+        Do Until done() OrElse Date.Now > ends
+            Threading.Thread.Sleep(10)
+        Loop
+        Threading.Thread.Sleep(500)
+    End Sub
+
+    ''' <summary>
     ''' Shows a new Form1, with a new ad and Customize window, as the program starts it and, once
     ''' the ad offers its skip prompt, clicks it. The ad's countdown runs fast here; the start tests
     ''' keep its real pace.
