@@ -317,14 +317,6 @@ Public Class Form1
         minim.Image = My.Resources.minim
     End Sub
 
-    ''' <summary>
-    ''' Stopping here makes each Start undo exactly one edit.
-    ''' </summary>
-    Private Sub runner_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles runner.Tick
-        Documentbox.Undo()
-        runner.Stop()
-    End Sub
-
     Private Sub updatelink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         System.Diagnostics.Process.Start("http://blog.example/2014/04/mini-fast-web-editor.html")
     End Sub
