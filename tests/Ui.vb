@@ -118,10 +118,7 @@ Friend Module Ui
         Dim centre As Point
         Run(Sub() centre = target.PointToScreen(New Point(target.Width \ 2, target.Height \ 2)))
         Process.Start("xdotool", String.Format("mousemove {0} {1} click 1 key {2}", centre.X, centre.Y, keys)).WaitForExit()
-        Dim ends As Date = Date.Now.AddSeconds(20)
-        Do Until done() OrElse Date.Now > ends
-            Threading.Thread.Sleep(10)
-        Loop
+        WaitFor(done)
         Threading.Thread.Sleep(500)
     End Sub
 
