@@ -99,15 +99,14 @@ Friend Module Ui
     ''' <summary>
     ''' Calls a method that the form keeps to itself, such as ProcessDialogKey.
     ''' </summary>
-    Function Invoke(ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
+    Sub Invoke(ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object)
         Dim found As MethodInfo = target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
         Try
-            Return found.Invoke(target, args)
+            found.Invoke(target, args)
         Catch ex As TargetInvocationException
             ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
-            Return Nothing
         End Try
-    End Function
+    End Sub
 
     ''' <summary>
     ''' Clicks into the control and presses keys with xdotool ("a b c ctrl+s"), as a user does.
