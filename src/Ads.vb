@@ -50,6 +50,7 @@ Public Class Ads
 
     Private Sub blink_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles blink.Tick
         ' A black bar means the mouse is held down, so red turns white there instead of black.
+        ' White on the white bar, left by a press that ended off the bar, turns red.
         If Me.adlab.ForeColor = Color.Black And Me.adbar.BackColor = Color.White Then
             Me.adlab.ForeColor = Color.Red
         ElseIf Me.adlab.ForeColor = Color.Black And Me.adbar.BackColor = Color.Black Then
@@ -58,6 +59,8 @@ Public Class Ads
             Me.adlab.ForeColor = Color.Black
         ElseIf Me.adlab.ForeColor = Color.Red And Me.adbar.BackColor = Color.Black Then
             Me.adlab.ForeColor = Color.White
+        ElseIf Me.adlab.ForeColor = Color.White And Me.adbar.BackColor = Color.White Then
+            Me.adlab.ForeColor = Color.Red
         End If
         If Me.adlab.Text = "Skip Ad Here >>>" Then
             Me.adlab.Text = "Skip Ad Here >"

@@ -48,7 +48,8 @@ Public Class Form1
 
     ''' <summary>
     ''' The shortcut keys below return True, so they are marked as handled and their letter does not
-    ''' go on to the text box. Every other key returns False and goes on as usual.
+    ''' go on to the text box. Every other key goes to the form's own handling, such as Tab between
+    ''' controls.
     ''' </summary>
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
         Select Case keyData
@@ -67,7 +68,7 @@ Public Class Form1
             Case Keys.Control Or Keys.N
                 Newfile()
             Case Else
-                Return False
+                Return MyBase.ProcessDialogKey(keyData)
         End Select
         Return True
     End Function
@@ -140,8 +141,7 @@ Public Class Form1
 
     ''' <summary>
     ''' File.AppendText adds to any existing content. Both callers delete an existing file first, so
-    ''' the file ends up holding only the current text. Any failure is swallowed and "Completed!" is
-    ''' not shown.
+    ''' the file ends up holding only the current text. A failure is shown in place of "Completed!".
     ''' </summary>
     Sub writethat()
         Try
@@ -156,6 +156,7 @@ Public Class Form1
 
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
@@ -202,8 +203,8 @@ Public Class Form1
 
     Sub savefile()
         Try
-            ' The "Untitle" marker gets a "_" prefix. After this it no longer matches "Untitle",
-            ' so the marker checks elsewhere stop treating the document as new.
+            ' The "Untitle" marker gets a "_" prefix while the dialog is open. A cancel puts the
+            ' marker back, so the document stays new.
             If sv.FileName = "Untitle" Then
                 sv.FileName = "_" + sv.FileName
             End If
@@ -222,6 +223,8 @@ Public Class Form1
                 ' Only a confirmed Save As changes the window caption. A plain save through svv
                 ' leaves the caption as it is.
                 Me.Text = "EUPAL Maker : " + sv.FileName
+            ElseIf sv.FileName = "_Untitle" Then
+                sv.FileName = "Untitle"
             End If
         Catch ex As Exception
         End Try
@@ -234,9 +237,9 @@ Public Class Form1
         Else
             If MsgBox("Would you like to save this?", MsgBoxStyle.YesNo, "Question") = MsgBoxResult.Yes Then
                 ' This must run before the file name is reset, because svv saves to sv.FileName.
-                ' If the document is untitled and the Save As dialog is cancelled, the template
-                ' still replaces the text, and the old text is lost.
+                ' If the save is cancelled or fails, the text stays and nothing is reset.
                 svv()
+                If Not My.Computer.FileSystem.FileExists(sv.FileName) OrElse My.Computer.FileSystem.ReadAllText(sv.FileName) <> Me.Documentbox.Text Then Exit Sub
                 sv.FileName = "Untitle"
                 op.FileName = "Untitle"
                 Me.loclab.Text = "Untitle"
@@ -745,9 +748,9 @@ Public Class Form1
 
     Sub testandsave()
         svv()
-        ' Opens whatever sv.FileName holds after the save attempt, using the program associated
-        ' with its extension.
-        System.Diagnostics.Process.Start(sv.FileName)
+        ' Opens the saved file with the program associated with its extension. Nothing is opened
+        ' when the save was cancelled and there is no file.
+        If My.Computer.FileSystem.FileExists(sv.FileName) Then System.Diagnostics.Process.Start(sv.FileName)
     End Sub
 
     Private Sub test_testandsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles test_testandsave.Click

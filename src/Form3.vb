@@ -1,9 +1,9 @@
 Public Class Form3
 
     Private Sub Form3_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        ' Every close request is cancelled and the form only hidden, whatever the close reason, so
-        ' this one instance and its chosen values survive to be shown again.
-        e.Cancel = True
+        ' A user's close request is cancelled and the form only hidden, so this one instance and
+        ' its chosen values survive to be shown again. A shutdown or an exit is let through.
+        e.Cancel = (e.CloseReason = CloseReason.UserClosing)
         Me.Hide()
     End Sub
 
@@ -53,15 +53,18 @@ Public Class Form3
     ''' </summary>
     Private Sub defaultbutt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles defaultbutt.Click
         textback.BackColor = Color.Black
+        textbackcol.Color = Color.Black
         Form1.Documentbox.BackColor = Color.Black
         My.Settings.bgcolor = Color.Black
 
         textcolor.BackColor = Color.White
+        textcol.Color = Color.White
         Form1.Documentbox.ForeColor = Color.White
         My.Settings.textcolor = Color.White
 
         fontlab.Text = My.Settings.defont.FontFamily.Name & ", " & My.Settings.defont.Size & " pt."
         Form1.Documentbox.Font = My.Settings.defont
+        fontbox.Font = My.Settings.defont
         My.Settings.font = My.Settings.defont
         My.Settings.Save()
 

@@ -88,6 +88,9 @@ Public Class CustomizeTests
                        Assert.False(custom.IsDisposed)
                        Assert.Same(custom, Customize())
                    Next
+                   Dim shutdown As New FormClosingEventArgs(CloseReason.WindowsShutDown, False)
+                   Ui.Invoke(custom, "OnFormClosing", shutdown)
+                   Assert.False(shutdown.Cancel)
                End Sub)
     End Sub
 End Class

@@ -28,6 +28,12 @@ Public Class FileTests
                    Assert.False(asked.Enabled)
                    Assert.Equal(Program.Resources.HTML_Start, editor.Documentbox.Text)
                    Assert.Equal("Untitle", editor.loclab.Text)
+
+                   editor.Documentbox.Text = "<p>draft</p>"
+                   Ui.Answer("Yes")
+                   Ui.Answer("Cancel")
+                   editor.file_new.PerformClick()
+                   Assert.Equal("<p>draft</p>", editor.Documentbox.Text)
                End Sub)
     End Sub
 
@@ -56,6 +62,8 @@ Public Class FileTests
                    Dim page As String = Path.Combine(Ui.NewFolder(), "page.html")
                    Dim editor As Form1 = Ui.OpenEditor()
                    editor.Documentbox.Text = "<p>a longer first text</p>"
+                   Ui.Answer("Cancel")
+                   editor.file_save.PerformClick()
                    Ui.Answer("Save", page)
                    Dim completed As Windows.Forms.Timer = Ui.Answer("OK")
                    editor.file_save.PerformClick()
@@ -150,6 +158,8 @@ Public Class FileTests
                    Dim page As String = Path.Combine(Ui.NewFolder(), "page.html")
                    Dim editor As Form1 = Ui.OpenEditor()
                    editor.Documentbox.Text = "<p>tested</p>"
+                   Ui.Answer("Cancel")
+                   editor.test_testandsave.PerformClick()
                    Ui.Answer("Save", page)
                    Ui.Answer("OK")
                    Assert.Throws(Of ComponentModel.Win32Exception)(Sub() editor.test_testandsave.PerformClick())
