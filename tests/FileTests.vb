@@ -7,8 +7,7 @@ Public Class FileTests
     <Fact>
     Public Sub NewFillsAnEmptyBoxAndAsksBeforeReplacingText()
         Ui.Run(Sub()
-                   Dim folder As String = Ui.NewFolder()
-                   Dim page As String = Path.Combine(folder, "page.html")
+                   Dim page As String = Path.Combine(Ui.NewFolder(), "page.html")
                    File.WriteAllText(page, "<p>old</p>")
                    Dim editor As Form1 = Ui.OpenEditor()
                    Ui.Answer("Open", page)
