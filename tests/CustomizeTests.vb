@@ -1,5 +1,5 @@
 ''' <summary>
-''' J14 and J15: the Customize window, its settings and the links and menu items that open it.
+''' The Customize window, its settings and the links and menu items that open it.
 ''' </summary>
 Public Class CustomizeTests
 

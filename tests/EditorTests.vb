@@ -1,5 +1,5 @@
 ''' <summary>
-''' J9, J10, J12 and J13: Form1's menu bar, its Edit and View menus and its window buttons.
+''' Form1's menu bar, its Edit and View menus and its window buttons.
 ''' </summary>
 Public Class EditorTests
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' J2 to J7: New, Open, Save, Save As, Test and Test and Save, through Form1's File and Test
+''' New, Open, Save, Save As, Test and Test and Save, through Form1's File and Test
 ''' menus, with their dialogs and message boxes answered as a user answers them.
 ''' </summary>
 Public Class FileTests

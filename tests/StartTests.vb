@@ -1,5 +1,5 @@
 ''' <summary>
-''' J1: the start, the ad gate, and the saved colours and font that Form1_Load applies.
+''' The start, the ad gate, and the saved colours and font that Form1_Load applies.
 ''' </summary>
 Public Class StartTests
 
