@@ -1,5 +1,5 @@
 Public Class Ads
-    Dim i, px, a, k As Integer
+    Dim i, px, k As Integer
     Sub sel()
         ' Re-run after every text change because AutoSize changes the label width. For example,
         ' (594 - 141) / 2 = 226.5, which converts to 226.

@@ -9,7 +9,6 @@ Public Class Form1
     Private loc, cur As Point
     Dim rd As StreamReader
     Dim op As New OpenFileDialog
-    Dim mf As FileStream
     Dim wt As StreamWriter
     Dim testwt As StreamWriter
     Dim sv As New SaveFileDialog
@@ -38,7 +37,6 @@ Public Class Form1
         AppSize = Me.Size
     End Sub
     '-----
-    Dim se As System.Text.Encoding
     ''' <summary>
     ''' Holds "normal" or "maxim". Only "normal" allows drag-resizing, and maxim_Click switches
     ''' between the two.
@@ -502,7 +500,6 @@ Public Class Form1
 
     Private Sub view_50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles view_50.Click
         Try
-            Dim va As Object = Nothing
             Dim ax As Object = Me.WebBrowser.ActiveXInstance
             ' ExecWB is late-bound on the browser's ActiveX object, and the third argument is the
             ' zoom in percent. Any failure is swallowed, and the check marks below are then left
@@ -525,7 +522,6 @@ Public Class Form1
 
     Private Sub view_75_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles view_75.Click
         Try
-            Dim va As Object = Nothing
             Dim ax As Object = Me.WebBrowser.ActiveXInstance
             ax.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 75, IntPtr.Zero)
             Me.view_50.Checked = False
@@ -542,7 +538,6 @@ Public Class Form1
 
     Private Sub view_100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles view_100.Click
         Try
-            Dim va As Object = Nothing
             Dim ax As Object = Me.WebBrowser.ActiveXInstance
             ax.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 100, IntPtr.Zero)
             Me.view_50.Checked = False
@@ -559,7 +554,6 @@ Public Class Form1
 
     Private Sub view_125_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles view_125.Click
         Try
-            Dim va As Object = Nothing
             Dim ax As Object = Me.WebBrowser.ActiveXInstance
             ax.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 125, IntPtr.Zero)
             Me.view_50.Checked = False
@@ -576,7 +570,6 @@ Public Class Form1
 
     Private Sub view_150_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles view_150.Click
         Try
-            Dim va As Object = Nothing
             Dim ax As Object = Me.WebBrowser.ActiveXInstance
             ax.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 150, IntPtr.Zero)
             Me.view_50.Checked = False
@@ -593,7 +586,6 @@ Public Class Form1
 
     Private Sub view_200_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles view_200.Click
         Try
-            Dim va As Object = Nothing
             Dim ax As Object = Me.WebBrowser.ActiveXInstance
             ax.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 200, IntPtr.Zero)
             Me.view_50.Checked = False
@@ -694,7 +686,6 @@ Public Class Form1
 
     Private Sub view_175_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles view_175.Click
         Try
-            Dim va As Object = Nothing
             Dim ax As Object = Me.WebBrowser.ActiveXInstance
             ax.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 175, IntPtr.Zero)
             Me.view_50.Checked = False
