@@ -52,7 +52,7 @@ Public Class Form1
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
         Select Case keyData
             Case Keys.Control Or Keys.S
-                svv()
+                save()
             Case Keys.Control Or Keys.O
                 openfile()
             Case Keys.Alt Or Keys.Control Or Keys.S
@@ -162,7 +162,7 @@ Public Class Form1
     ''' "Untitle" marks a document with no file yet, and that case goes to Save As. Otherwise the
     ''' current file is deleted and rewritten in place.
     ''' </summary>
-    Sub svv()
+    Sub save()
         Try
             If sv.FileName = "Untitle" Then
                 savefile()
@@ -218,7 +218,7 @@ Public Class Form1
                     writethat()
                 End If
                 op.FileName = sv.FileName
-                ' Only a confirmed Save As changes the window caption. A plain save through svv
+                ' Only a confirmed Save As changes the window caption. A plain Save
                 ' leaves the caption as it is.
                 Me.Text = "EUPAL Maker : " + sv.FileName
             ElseIf sv.FileName = "_Untitle" Then
@@ -234,9 +234,9 @@ Public Class Form1
             Me.Documentbox.Text = My.Resources.HTML_Start
         Else
             If MsgBox("Would you like to save this?", MsgBoxStyle.YesNo, "Question") = MsgBoxResult.Yes Then
-                ' This must run before the file name is reset, because svv saves to sv.FileName.
+                ' This must run before the file name is reset, because save writes to sv.FileName.
                 ' If the save is cancelled or fails, the text stays and nothing is reset.
-                svv()
+                save()
                 If Not My.Computer.FileSystem.FileExists(sv.FileName) OrElse My.Computer.FileSystem.ReadAllText(sv.FileName) <> Me.Documentbox.Text Then Exit Sub
                 sv.FileName = "Untitle"
                 op.FileName = "Untitle"
@@ -432,7 +432,7 @@ Public Class Form1
     End Sub
 
     Private Sub file_save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles file_save.Click
-        svv()
+        save()
     End Sub
 
     Private Sub file_open_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles file_open.Click
@@ -738,7 +738,7 @@ Public Class Form1
     End Sub
 
     Sub testandsave()
-        svv()
+        save()
         ' Opens the saved file with the program associated with its extension. Nothing is opened
         ' when the save was cancelled and there is no file.
         If My.Computer.FileSystem.FileExists(sv.FileName) Then System.Diagnostics.Process.Start(sv.FileName)
