@@ -337,11 +337,11 @@ Public Class Form1
         Form3.control.SelectedIndex = 1
         Form3.Show()
     End Sub
-    Dim r As Object = My.Resources.bar_small_2
-    Dim b As Object = My.Resources.bar_small
+    Dim pressedbar As Image = My.Resources.bar_small_2
+    Dim normalbar As Image = My.Resources.bar_small
     Private Sub filelab_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles filelab.Click, filebutt.Click
         filemenu.Show(filebutt, New Point(0, filebutt.Height))
-        filebutt.BackgroundImage = r
+        filebutt.BackgroundImage = pressedbar
         filelab.ForeColor = Color.White
     End Sub
 
@@ -351,73 +351,73 @@ Public Class Form1
         ' visibility change therefore flips the colour, and the click's own assignment only
         ' repeats it.
         If filelab.ForeColor = Color.White Then
-            filebutt.BackgroundImage = b
+            filebutt.BackgroundImage = normalbar
             filelab.ForeColor = Color.Black
         Else
-            filebutt.BackgroundImage = r
+            filebutt.BackgroundImage = pressedbar
             filelab.ForeColor = Color.White
         End If
     End Sub
     Private Sub editlab_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles editlab.Click, editbutt.Click
         editmenu.Show(editbutt, New Point(0, editbutt.Height))
-        editbutt.BackgroundImage = r
+        editbutt.BackgroundImage = pressedbar
         editlab.ForeColor = Color.White
     End Sub
 
     Private Sub editmenu_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles editmenu.VisibleChanged
         If editlab.ForeColor = Color.White Then
-            editbutt.BackgroundImage = b
+            editbutt.BackgroundImage = normalbar
             editlab.ForeColor = Color.Black
         Else
-            editbutt.BackgroundImage = r
+            editbutt.BackgroundImage = pressedbar
             editlab.ForeColor = Color.White
         End If
     End Sub
 
     Private Sub viewlabel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles viewlab.Click, viewbutt.Click
         viewmenu.Show(viewbutt, New Point(0, viewbutt.Height))
-        viewbutt.BackgroundImage = r
+        viewbutt.BackgroundImage = pressedbar
         viewlab.ForeColor = Color.White
     End Sub
 
     Private Sub viewmenu_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles viewmenu.VisibleChanged
         If viewlab.ForeColor = Color.White Then
-            viewbutt.BackgroundImage = b
+            viewbutt.BackgroundImage = normalbar
             viewlab.ForeColor = Color.Black
         Else
-            viewbutt.BackgroundImage = r
+            viewbutt.BackgroundImage = pressedbar
             viewlab.ForeColor = Color.White
         End If
     End Sub
 
     Private Sub testlab_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles testlab.Click, testbutt.Click
         testmenu.Show(testbutt, New Point(0, testbutt.Height))
-        testbutt.BackgroundImage = r
+        testbutt.BackgroundImage = pressedbar
         testlab.ForeColor = Color.White
     End Sub
 
     Private Sub testmenu_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles testmenu.VisibleChanged
         If testlab.ForeColor = Color.White Then
-            testbutt.BackgroundImage = b
+            testbutt.BackgroundImage = normalbar
             testlab.ForeColor = Color.Black
         Else
-            testbutt.BackgroundImage = r
+            testbutt.BackgroundImage = pressedbar
             testlab.ForeColor = Color.White
         End If
     End Sub
 
     Private Sub customizelab_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles customizelab.Click, customizebutt.Click
         customizemenu.Show(customizebutt, New Point(0, customizebutt.Height))
-        customizebutt.BackgroundImage = r
+        customizebutt.BackgroundImage = pressedbar
         customizelab.ForeColor = Color.White
     End Sub
 
     Private Sub customizemenu_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles customizemenu.VisibleChanged
         If customizelab.ForeColor = Color.White Then
-            customizebutt.BackgroundImage = b
+            customizebutt.BackgroundImage = normalbar
             customizelab.ForeColor = Color.Black
         Else
-            customizebutt.BackgroundImage = r
+            customizebutt.BackgroundImage = pressedbar
             customizelab.ForeColor = Color.White
         End If
     End Sub
