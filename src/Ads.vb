@@ -1,6 +1,6 @@
 Public Class Ads
-    Dim i, px, k As Integer
-    Sub sel()
+    Dim i, px, skipped As Integer
+    Sub centerlabel()
         ' Re-run after every text change because AutoSize changes the label width. For example,
         ' (594 - 141) / 2 = 226.5, which converts to 226.
         px = ((Me.adbar.Width - Me.adlab.Width) / 2)
@@ -8,17 +8,17 @@ Public Class Ads
     End Sub
 
     Private Sub Ads_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' k stays 0 until the skip prompt is clicked, so closing early also closes Form1, the main
-        ' form, which ends the application.
-        If k = 0 Then
+        ' skipped stays 0 until the skip prompt is clicked, so closing early also closes Form1, the
+        ' main form, which ends the application.
+        If skipped = 0 Then
             Form1.Close()
         End If
     End Sub
 
     Private Sub Ads_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        sel()
+        centerlabel()
         i = 5
-        k = 0
+        skipped = 0
         Me.Waiter.Start()
         ' Both are disabled so clicks do nothing until the countdown ends.
         Me.adlab.Enabled = False
@@ -35,7 +35,7 @@ Public Class Ads
         If i = 0 Then
             Me.Waiter.Stop()
             Me.adlab.Text = "Skip Ad Here >>>"
-            sel()
+            centerlabel()
             Me.adlab.ForeColor = Color.Black
             Me.blink.Start()
             Me.adlab.Enabled = True
@@ -43,7 +43,7 @@ Public Class Ads
         Else
             i = i - 1
             Me.adlab.Text = "Skip Ad in (" & CStr(i) & ")"
-            sel()
+            centerlabel()
         End If
 
     End Sub
@@ -70,13 +70,13 @@ Public Class Ads
             Me.adlab.Text = "Skip Ad Here >>>"
         End If
 
-        sel()
+        centerlabel()
     End Sub
 
     Private Sub adlab_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles adbar.Click, adlab.Click
         Me.blink.Stop()
         ' Set before hiding so the later Close does not close Form1.
-        k = 1
+        skipped = 1
         Me.Hide()
         ' Failures are swallowed so the killer timer still starts.
         Try
