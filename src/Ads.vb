@@ -42,7 +42,7 @@ Public Class Ads
             Me.adbar.Enabled = True
         Else
             i = i - 1
-            Me.adlab.Text = "Skip Ad in (" & CStr(i) & ")"
+            Me.adlab.Text = "Skip Ad in (" & i & ")"
             centerlabel()
         End If
 
