@@ -500,11 +500,10 @@ Public Class Form1
 
     Private Sub view_50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles view_50.Click
         Try
-            Dim ax As Object = Me.WebBrowser.ActiveXInstance
             ' ExecWB is late-bound on the browser's ActiveX object, and the third argument is the
             ' zoom in percent. Any failure is swallowed, and the check marks below are then left
             ' unchanged.
-            ax.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 50, IntPtr.Zero)
+            Me.WebBrowser.ActiveXInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 50, IntPtr.Zero)
             ' CheckOnClick has already toggled the clicked item. Setting all seven items
             ' explicitly keeps exactly one checked, including when the current level is clicked
             ' again. Each zoom handler follows this pattern.
@@ -522,8 +521,7 @@ Public Class Form1
 
     Private Sub view_75_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles view_75.Click
         Try
-            Dim ax As Object = Me.WebBrowser.ActiveXInstance
-            ax.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 75, IntPtr.Zero)
+            Me.WebBrowser.ActiveXInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 75, IntPtr.Zero)
             Me.view_50.Checked = False
             Me.view_75.Checked = True
             Me.view_100.Checked = False
@@ -538,8 +536,7 @@ Public Class Form1
 
     Private Sub view_100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles view_100.Click
         Try
-            Dim ax As Object = Me.WebBrowser.ActiveXInstance
-            ax.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 100, IntPtr.Zero)
+            Me.WebBrowser.ActiveXInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 100, IntPtr.Zero)
             Me.view_50.Checked = False
             Me.view_75.Checked = False
             Me.view_100.Checked = True
@@ -554,8 +551,7 @@ Public Class Form1
 
     Private Sub view_125_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles view_125.Click
         Try
-            Dim ax As Object = Me.WebBrowser.ActiveXInstance
-            ax.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 125, IntPtr.Zero)
+            Me.WebBrowser.ActiveXInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 125, IntPtr.Zero)
             Me.view_50.Checked = False
             Me.view_75.Checked = False
             Me.view_100.Checked = False
@@ -570,8 +566,7 @@ Public Class Form1
 
     Private Sub view_150_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles view_150.Click
         Try
-            Dim ax As Object = Me.WebBrowser.ActiveXInstance
-            ax.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 150, IntPtr.Zero)
+            Me.WebBrowser.ActiveXInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 150, IntPtr.Zero)
             Me.view_50.Checked = False
             Me.view_75.Checked = False
             Me.view_100.Checked = False
@@ -586,8 +581,7 @@ Public Class Form1
 
     Private Sub view_200_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles view_200.Click
         Try
-            Dim ax As Object = Me.WebBrowser.ActiveXInstance
-            ax.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 200, IntPtr.Zero)
+            Me.WebBrowser.ActiveXInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 200, IntPtr.Zero)
             Me.view_50.Checked = False
             Me.view_75.Checked = False
             Me.view_100.Checked = False
@@ -686,8 +680,7 @@ Public Class Form1
 
     Private Sub view_175_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles view_175.Click
         Try
-            Dim ax As Object = Me.WebBrowser.ActiveXInstance
-            ax.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 175, IntPtr.Zero)
+            Me.WebBrowser.ActiveXInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 175, IntPtr.Zero)
             Me.view_50.Checked = False
             Me.view_75.Checked = False
             Me.view_100.Checked = False
