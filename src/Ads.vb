@@ -1,5 +1,5 @@
 Public Class Ads
-    Dim i, px, skipped As Integer
+    Dim countdown, px, skipped As Integer
     Sub centerlabel()
         ' Re-run after every text change because AutoSize changes the label width. For example,
         ' (594 - 141) / 2 = 226.5, which converts to 226.
@@ -17,7 +17,7 @@ Public Class Ads
 
     Private Sub Ads_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         centerlabel()
-        i = 5
+        countdown = 5
         skipped = 0
         Me.Waiter.Start()
         ' Both are disabled so clicks do nothing until the countdown ends.
@@ -30,9 +30,9 @@ Public Class Ads
     End Sub
 
     Private Sub Waiter_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Waiter.Tick
-        ' i starts at 5, so ticks show (4) down to (0) and the sixth tick, about six seconds in,
-        ' shows the prompt.
-        If i = 0 Then
+        ' countdown starts at 5, so ticks show (4) down to (0) and the sixth tick, about six
+        ' seconds in, shows the prompt.
+        If countdown = 0 Then
             Me.Waiter.Stop()
             Me.adlab.Text = "Skip Ad Here >>>"
             centerlabel()
@@ -41,8 +41,8 @@ Public Class Ads
             Me.adlab.Enabled = True
             Me.adbar.Enabled = True
         Else
-            i = i - 1
-            Me.adlab.Text = "Skip Ad in (" & i & ")"
+            countdown = countdown - 1
+            Me.adlab.Text = "Skip Ad in (" & countdown & ")"
             centerlabel()
         End If
 
