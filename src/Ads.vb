@@ -1,10 +1,9 @@
 Public Class Ads
-    Dim countdown, px, skipped As Integer
+    Dim countdown, skipped As Integer
     Sub centerlabel()
         ' Re-run after every text change because AutoSize changes the label width. For example,
         ' (594 - 141) / 2 = 226.5, which converts to 226.
-        px = ((Me.adbar.Width - Me.adlab.Width) / 2)
-        Me.adlab.Location = New Point(px, 7)
+        Me.adlab.Location = New Point((Me.adbar.Width - Me.adlab.Width) / 2, 7)
     End Sub
 
     Private Sub Ads_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
