@@ -287,12 +287,11 @@ Public Class Form1
         End Try
     End Sub
 
-    Dim locate As Point
     Private Sub maxim_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maxim.Click
         ' Maximizing fills the working area of the screen. Restoring always returns to 680x440,
         ' whatever the size was before, and keeps the current position.
         If maxy = "normal" Then
-            Me.Location = locate
+            Me.Location = Point.Empty
             Me.Width = My.Computer.Screen.WorkingArea.Width
             Me.Height = My.Computer.Screen.WorkingArea.Height
             maxy = "maxim"
