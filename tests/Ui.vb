@@ -21,6 +21,12 @@ Friend Module Ui
         loopThread.SetApartmentState(Threading.ApartmentState.STA)
         loopThread.Start()
         ready.WaitOne()
+        ' Ends the loop before Mono aborts the thread at exit, as an abort in the middle of a
+        ' paint makes a finalizer throw and the run exit with 1.
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
+                                                            made.BeginInvoke(New MethodInvoker(AddressOf Application.ExitThread))
+                                                            loopThread.Join()
+                                                        End Sub
         Return made
     End Function
 
